@@ -22,6 +22,20 @@ Public Class Form1Tests
         CType(Box(button), Button).PerformClick()
     End Sub
 
+    Private Function PressAndCountMessages(button As String) As Integer
+        Dim shown = 0
+        Dim onIdle As EventHandler = Sub()
+                                         For Each message In Application.OpenForms.OfType(Of Form)().Where(Function(f) TypeOf f IsNot ShapeCalculator.Form1).ToArray()
+                                             shown += 1
+                                             message.Close()
+                                         Next
+                                     End Sub
+        AddHandler Application.Idle, onIdle
+        Press(button)
+        RemoveHandler Application.Idle, onIdle
+        Return shown
+    End Function
+
     <Fact>
     Public Sub StartShowsForm1WithFourBoxes()
         Dim boxes As String() = Nothing
@@ -44,6 +58,14 @@ Public Class Form1Tests
         Press("RectCalculate")
         Assert.Equal("12", Box("RectAreaText").Text)
         Assert.Equal("14", Box("RectPeriText").Text)
+        Box("RectLengthText").Text = "2.5"
+        Press("RectCalculate")
+        Assert.Equal("10.0", Box("RectAreaText").Text)
+        Assert.Equal("13.0", Box("RectPeriText").Text)
+        Box("RectLengthText").Text = "50000"
+        Box("RectWidthText").Text = "50000"
+        Press("RectCalculate")
+        Assert.Equal("2500000000", Box("RectAreaText").Text)
     End Sub
 
     <Fact>
@@ -52,6 +74,9 @@ Public Class Form1Tests
         Box("TriHeightText").Text = "5"
         Press("TriCalculate")
         Assert.Equal("7.5", Box("TriAreaText").Text)
+        Box("TriBaseText").Text = "2.5"
+        Press("TriCalculate")
+        Assert.Equal("6.25", Box("TriAreaText").Text)
     End Sub
 
     <Fact>
@@ -60,6 +85,10 @@ Public Class Form1Tests
         Press("CircCalcText")
         Assert.Equal(CDec(Math.PI * 9).ToString(), Box("CircAreaText").Text)
         Assert.Equal(CDec(2 * Math.PI * 3).ToString(), Box("CircCircText").Text)
+        Box("CircRadiusText").Text = "2.5"
+        Press("CircCalcText")
+        Assert.Equal(CDec(Math.PI * 6.25).ToString(), Box("CircAreaText").Text)
+        Assert.Equal(CDec(2 * Math.PI * 2.5).ToString(), Box("CircCircText").Text)
     End Sub
 
     <Fact>
@@ -69,15 +98,15 @@ Public Class Form1Tests
         Box("TrapHeightText").Text = "5"
         Press("TrapCalculate")
         Assert.Equal("17.5", Box("TrapAreaText").Text)
+        Box("TrapB1Text").Text = "2.5"
+        Press("TrapCalculate")
+        Assert.Equal("16.25", Box("TrapAreaText").Text)
     End Sub
 
     <Fact>
-    Public Sub InputConvertsAsTheCommentsSay()
-        Box("RectWidthText").Text = "4"
-        Assert.Throws(Of InvalidCastException)(Sub() Press("RectCalculate"))
-        Box("RectLengthText").Text = "2.5"
-        Press("RectCalculate")
-        Assert.Equal("8", Box("RectAreaText").Text)
-        Assert.Throws(Of OverflowException)(Function() form.GetRectArea(50000, 50000))
+    Public Sub BlankInputShowsAMessageInEveryBox()
+        For Each button In {"RectCalculate", "TriCalculate", "CircCalcText", "TrapCalculate"}
+            Assert.Equal(1, PressAndCountMessages(button))
+        Next
     End Sub
 End Class
