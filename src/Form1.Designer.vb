@@ -41,7 +41,7 @@ Partial Class Form1
         Me.TriHeightText = New System.Windows.Forms.TextBox()
         Me.TriBaseText = New System.Windows.Forms.TextBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.CircCalcText = New System.Windows.Forms.Button()
+        Me.CircCalculate = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.CircCircText = New System.Windows.Forms.TextBox()
@@ -239,7 +239,7 @@ Partial Class Form1
         'GroupBox2
         '
         Me.GroupBox2.BackColor = System.Drawing.Color.Salmon
-        Me.GroupBox2.Controls.Add(Me.CircCalcText)
+        Me.GroupBox2.Controls.Add(Me.CircCalculate)
         Me.GroupBox2.Controls.Add(Me.Label5)
         Me.GroupBox2.Controls.Add(Me.Label9)
         Me.GroupBox2.Controls.Add(Me.CircCircText)
@@ -254,14 +254,14 @@ Partial Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Circle"
         '
-        'CircCalcText
+        'CircCalculate
         '
-        Me.CircCalcText.Location = New System.Drawing.Point(115, 71)
-        Me.CircCalcText.Name = "CircCalcText"
-        Me.CircCalcText.Size = New System.Drawing.Size(85, 82)
-        Me.CircCalcText.TabIndex = 8
-        Me.CircCalcText.Text = "Calculate"
-        Me.CircCalcText.UseVisualStyleBackColor = True
+        Me.CircCalculate.Location = New System.Drawing.Point(115, 71)
+        Me.CircCalculate.Name = "CircCalculate"
+        Me.CircCalculate.Size = New System.Drawing.Size(85, 82)
+        Me.CircCalculate.TabIndex = 8
+        Me.CircCalculate.Text = "Calculate"
+        Me.CircCalculate.UseVisualStyleBackColor = True
         '
         'Label5
         '
@@ -451,7 +451,7 @@ Partial Class Form1
     Friend WithEvents TriHeightText As TextBox
     Friend WithEvents TriBaseText As TextBox
     Friend WithEvents GroupBox2 As GroupBox
-    Friend WithEvents CircCalcText As Button
+    Friend WithEvents CircCalculate As Button
     Friend WithEvents Label5 As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents CircCircText As TextBox

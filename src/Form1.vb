@@ -32,7 +32,7 @@ Public Class Form1
         Return area
     End Function
 
-    Private Sub CircCalcText_Click(sender As Object, e As EventArgs) Handles CircCalcText.Click
+    Private Sub CircCalculate_Click(sender As Object, e As EventArgs) Handles CircCalculate.Click
         Try
             CircAreaText.Text = GetCircArea(CircRadiusText.Text)
             CircCircText.Text = GetCircCirc(CircRadiusText.Text)

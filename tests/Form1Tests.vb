@@ -82,11 +82,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub CircleGivesAreaAndCircumference()
         Box("CircRadiusText").Text = "3"
-        Press("CircCalcText")
+        Press("CircCalculate")
         Assert.Equal(CDec(Math.PI * 9).ToString(), Box("CircAreaText").Text)
         Assert.Equal(CDec(2 * Math.PI * 3).ToString(), Box("CircCircText").Text)
         Box("CircRadiusText").Text = "2.5"
-        Press("CircCalcText")
+        Press("CircCalculate")
         Assert.Equal(CDec(Math.PI * 6.25).ToString(), Box("CircAreaText").Text)
         Assert.Equal(CDec(2 * Math.PI * 2.5).ToString(), Box("CircCircText").Text)
     End Sub
@@ -105,7 +105,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BlankInputShowsAMessageInEveryBox()
-        For Each button In {"RectCalculate", "TriCalculate", "CircCalcText", "TrapCalculate"}
+        For Each button In {"RectCalculate", "TriCalculate", "CircCalculate", "TrapCalculate"}
             Assert.Equal(1, PressAndCountMessages(button))
         Next
     End Sub
