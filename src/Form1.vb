@@ -12,10 +12,10 @@ Public Class Form1
     End Sub
 
     Function GetRectArea(length As Decimal, width As Decimal) As Decimal
-        Return CDec(length * width)
+        Return length * width
     End Function
     Function GetRectPeri(length As Decimal, width As Decimal) As Decimal
-        Return CDec(2 * length + 2 * width)
+        Return 2 * length + 2 * width
     End Function
 
     Private Sub TriCalculate_Click(sender As Object, e As EventArgs) Handles TriCalculate.Click
