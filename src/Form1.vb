@@ -28,8 +28,7 @@ Public Class Form1
 
     Function GetTriArea(base As Decimal, height As Decimal) As Decimal
         ' 0.5 makes this Double arithmetic: base 3, height 5 gives 7.5.
-        Dim area As Decimal = 0.5 * base * height
-        Return area
+        Return 0.5 * base * height
     End Function
 
     Private Sub CircCalculate_Click(sender As Object, e As EventArgs) Handles CircCalculate.Click
@@ -42,12 +41,10 @@ Public Class Form1
     End Sub
 
     Function GetCircArea(radius As Decimal) As Decimal
-        Dim area As Decimal = Math.PI * (radius * radius)
-        Return area
+        Return Math.PI * (radius * radius)
     End Function
     Function GetCircCirc(radius As Decimal) As Decimal
-        Dim circum As Decimal = 2 * Math.PI * radius
-        Return circum
+        Return 2 * Math.PI * radius
     End Function
 
     Private Sub TrapCalculate_Click(sender As Object, e As EventArgs) Handles TrapCalculate.Click
@@ -60,8 +57,7 @@ Public Class Form1
 
     Function GetTrapArea(a As Decimal, b As Decimal, h As Decimal) As Decimal
         ' / keeps the half of an odd sum: (3 + 4) / 2 * 5 = 17.5.
-        Dim area As Decimal = (a + b) / 2 * h
-        Return area
+        Return (a + b) / 2 * h
     End Function
 
 End Class
